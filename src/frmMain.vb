@@ -236,6 +236,7 @@ Partial Public Class frmMain
         Dim i As Integer
         Dim strPKMList(492) As String
         Dim strLevels(99) As String
+        Dim strTypes() As String
         Dim cblSlot() As ComboBox = getSlotCombos()
 
         ' The tabs stay off until a ROM has passed the version check.
@@ -280,8 +281,9 @@ Partial Public Class frmMain
         Next
 
         ' Types and growth groups are listed in the order of the values the ROM stores.
-        cblAtt1.Items.AddRange(Split("一般 格斗 飞行 毒 地面 岩石 虫 幽灵 钢 ？？？ 火 水 草 电 超能力 冰 龙 恶"))
-        cblAtt2.Items.AddRange(Split("一般 格斗 飞行 毒 地面 岩石 虫 幽灵 钢 ？？？ 火 水 草 电 超能力 冰 龙 恶"))
+        strTypes = Split("一般 格斗 飞行 毒 地面 岩石 虫 幽灵 钢 ？？？ 火 水 草 电 超能力 冰 龙 恶")
+        cblAtt1.Items.AddRange(strTypes)
+        cblAtt2.Items.AddRange(strTypes)
         cblMaxExp.Items.AddRange(Split("1000000 600000 1640000 1059860 800000 1250000"))
 
         ReDim strStreetName(29)

@@ -12,8 +12,9 @@ Friend Module RomFile
         Return bytRom
     End Function
 
+    ' The tests run one at a time, so one file in the temp folder serves them all.
     Friend Function saveRom(ByVal bytRom() As Byte) As String
-        Dim strFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".nds")
+        Dim strFile As String = Path.Combine(Path.GetTempPath(), "PocketMonDRomEditor.Tests.nds")
         File.WriteAllBytes(strFile, bytRom)
         Return strFile
     End Function
