@@ -364,7 +364,6 @@ Partial Public Class frmMain
         End If
     End Sub
 
-
     ''' <summary>
     ''' True lets the user change the editable fields of the three editing pages and save them;
     ''' False leaves them readable but not changeable. The lists stay usable in both modes.
