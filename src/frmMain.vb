@@ -435,6 +435,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' Nothing is saved until a PKM has been chosen.
+        If lstPKMName.SelectedIndex < 0 Then Exit Sub
         ' Only the editable bytes change; the rest of values is written back as it was read.
         values(0) = CByte(txtHP.Text)
         values(1) = CByte(txtPATK.Text)
@@ -491,7 +493,8 @@ Partial Public Class frmMain
         Dim bytSlots(24 * 4 - 1) As Byte
         Dim i As Integer
 
-        ' An empty combo saves 0.
+        ' Nothing is saved until a street has been chosen; an empty combo saves 0.
+        If cblStreet.SelectedIndex < 0 Then Exit Sub
         For i = 0 To 23
             BitConverter.GetBytes(CUInt(cblSlot(i).SelectedIndex + 1)).CopyTo(bytSlots, i * 4)
         Next
@@ -523,6 +526,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnSavePrice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePrice.Click
+        ' Nothing is saved until an item has been chosen.
+        If lstItemList.SelectedIndex < 0 Then Exit Sub
         writeRom(getItemAddress(), BitConverter.GetBytes(CUShort(txtItemPrice.Text)))
     End Sub
 

@@ -64,6 +64,7 @@ Public Class BaseStatsTests
         Dim lngAddress As Long = PKM01_ADDRESS + 24 * &H2C
         Using frm As frmMain = openRom(strFile)
             frm.rbEditMode.PerformClick()
+            frm.btnSave.PerformClick()
             frm.lstPKMName.SelectedIndex = 24
             frm.txtHP.Text = "255"
             frm.txtBExp.Text = "0"

@@ -48,6 +48,8 @@ Public Class ItemPriceTests
         Dim lngAddress As Long = &H200 + ITEM01_ADDRESS + 16 * &H24
         Using frm As frmMain = openItems(strFile)
             frm.rbEditMode.PerformClick()
+            frm.txtItemPrice.Text = "4660"
+            frm.btnSavePrice.PerformClick()
             frm.lstItemList.SelectedIndex = 16
             Assert.Equal("300", frm.txtItemPrice.Text)
             frm.txtItemPrice.Text = "4660"

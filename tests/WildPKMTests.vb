@@ -56,8 +56,10 @@ Public Class WildPKMTests
         writeStreet(bytRom, lngAddress, 300)
         writeStreet(bytRom, lngAddress + &H1A8, 200)
         Dim strFile As String = saveRom(bytRom)
-        Using frm As frmMain = openStreets(bytRom, strFile, 1)
+        Using frm As frmMain = openStreets(bytRom, strFile, -1)
             frm.rbEditMode.PerformClick()
+            frm.btnSaveStreet.PerformClick()
+            frm.cblStreet.SelectedIndex = 1
             frm.cblPKMHL2.SelectedIndex = 49
             frm.cblPKMR1.SelectedIndex = 492
             frm.cblPKMVR1.SelectedIndex = -1

@@ -6,7 +6,7 @@ Public Class WindowTests
             frm.Show()
             Assert.False(frm.tbl1.Enabled)
             Assert.Equal("请先打开一个ROM", frm.lblRomName.Text)
-            Assert.Equal("000 无", frm.TextBox2.Lines(0))
+            Assert.StartsWith("000 无" & vbCrLf & "001 ", frm.TextBox2.Text)
             Assert.Equal("464 秘传之药", frm.TextBox2.Lines(464))
         End Using
     End Sub
