@@ -318,18 +318,18 @@ Partial Public Class frmMain
         br = New BinaryReader(fs)
 
         ' The edition is told by the last character of the first nine header characters: "D" sets
-        ' intVer 1, "P" sets intVer 2.
+        ' intVer to VER_DIAMOND, "P" to VER_PEAL.
         rom_version = New String(br.ReadChars(9))
         rom_version = rom_version.Trim()
 
         If rom_version.EndsWith("D") Then
             lblRomName.Text = "口袋妖怪版本：钻石,版本检查通过"
-            intVer = 1
+            intVer = VER_DIAMOND
             lngAddressOffset = 0
             tbl1.Enabled = True
         ElseIf rom_version.EndsWith("P") Then
             lblRomName.Text = "口袋妖怪版本：珍珠,版本检查通过"
-            intVer = 2
+            intVer = VER_PEAL
             lngAddressOffset = 0
             tbl1.Enabled = True
         Else
@@ -339,13 +339,13 @@ Partial Public Class frmMain
             rom_version = New String(br.ReadChars(9))
             If rom_version.EndsWith("D") Then
                 lblRomName.Text = "口袋妖怪版本：经SC软件转换后的钻石ROM,版本检查通过"
-                intVer = 1
+                intVer = VER_DIAMOND
                 tbl1.Enabled = True
                 ' Later reads add this offset, so data is found past the shifted header.
                 lngAddressOffset = lngSCOffset
             ElseIf rom_version.EndsWith("P") Then
                 lblRomName.Text = "口袋妖怪版本：经SC软件转换后的珍珠ROM,版本检查通过"
-                intVer = 2
+                intVer = VER_PEAL
                 lngAddressOffset = lngSCOffset
                 tbl1.Enabled = True
             Else
